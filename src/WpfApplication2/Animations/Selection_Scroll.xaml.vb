@@ -1,0 +1,13 @@
+Imports Transitionals.Transitions
+Imports Transitionals.Controls
+Imports System.Windows
+Imports System.Windows.Effects
+Imports System.Windows.Controls
+Imports System.Windows.Media.Animation
+Imports System.Windows.Threading
+
+Namespace WpfApplication2.Animations
+Public Partial Class Selection_Scroll
+    
+End Class
+End Namespace

@@ -1,0 +1,11 @@
+Imports System.Windows
+Imports System.Windows.Effects
+Imports System.Windows.Controls
+Imports System.Windows.Media.Animation
+Imports System.Windows.Threading
+
+Namespace WpfApplication2.Animations
+Public Partial Class Selection_ScrollInertia
+    
+End Class
+End Namespace

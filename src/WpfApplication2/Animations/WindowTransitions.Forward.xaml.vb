@@ -1,0 +1,9 @@
+Imports System.Windows.Controls
+
+Namespace WpfApplication2.Animations
+Partial Public Class WindowTransitions_Forward
+    Inherits UserControl
+
+
+End Class
+End Namespace

@@ -1,0 +1,7 @@
+Namespace WpfApplication2.Animations
+
+Partial Public Class WindowTransitions_MinWindows
+
+
+End Class
+End Namespace
