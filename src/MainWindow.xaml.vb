@@ -88,6 +88,19 @@ Partial Public Class MainWindow
         End If
     End Sub
 
+    Private Sub MainWindow_LocationChanged(sender As Object, e As EventArgs)
+        gMainWindowLocation = New Point(Left, Top)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the size for the settings window, and enables the maximise button again once the
+    ''' width is below its maximum.
+    ''' </summary>
+    Private Sub MainWindow_SizeChanged(sender As Object, e As SizeChangedEventArgs)
+        gMainWindowSize = New Point(Width, Height)
+        Maximised(Width >= kAppWindowWidthMax)
+    End Sub
+
     Public Sub Maximised(value As Boolean)
         Me.ctlWindowControls.Maximised = value
     End Sub
