@@ -49,7 +49,7 @@ Public Class ctlMenu
     Private Sub MenuItemClicked(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs)
         Dim menuItem As eMenuItem = GetItem(sender.Name)
         ' Every item's Selected is set here, so only the clicked one stays highlighted.
-        SetMenuItem(menuItem)
+        SelectedItem = menuItem
         ' The host receives the enum value, not the Integer that SelectedItem exposes.
         RaiseEvent Click(Me, menuItem)
     End Sub
@@ -57,7 +57,7 @@ Public Class ctlMenu
     Private Sub MenuItemKeyUp(ByVal sender As Object, ByVal e As System.Windows.Input.KeyEventArgs)
         If KeyTest(e) = True Then
             Dim menuItem As eMenuItem = GetItem(sender.Name)
-            SetMenuItem(menuItem)
+            SelectedItem = menuItem
             RaiseEvent Click(Me, menuItem)
         End If
     End Sub
