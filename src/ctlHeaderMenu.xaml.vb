@@ -20,6 +20,7 @@ Public Class ctlHeaderMenu
             ' later loop over the children.
             myitemList = value.Split(delimiterChars, System.StringSplitOptions.RemoveEmptyEntries)
             _ItemCount = myitemList.Length
+            StackPanel1.Children.Clear()
 
             ' If building an item throws, the exception is swallowed and the items already added
             ' stay.

@@ -12,6 +12,7 @@ Public Class ctlMenuItem
     Private Sub SplitMenuItems(ByRef source As String, ByRef Text1 As String, ByRef Text2 As String)
         Dim delimiterChars As Char() = {CType("|", Char)}
         Dim myitemList As Array = source.Split(delimiterChars, System.StringSplitOptions.RemoveEmptyEntries)
+        Text2 = ""
         Try
             Text1 = myitemList(0)
             Text2 = myitemList(1)

@@ -26,8 +26,8 @@ Partial Public Class ctlTitleValuePair
 
     Public Property Title() As String
         Get
-            ' Content is Nothing until a title is set, and ToString on it would fail.
-            Return lblTitle.Content.ToString()
+            ' Content is Nothing until a title is set, so Nothing is returned then.
+            Return lblTitle.Content?.ToString()
         End Get
         Set(ByVal value As String)
             lblTitle.Content = value

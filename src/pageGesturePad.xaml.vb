@@ -5,11 +5,12 @@ Class pageGesturePad
     Private WithEvents ctlGP3FingerGestures1 As ctlGP3FingerGestures
 
     ''' <summary>
-    ''' Loaded can fire again if this page is re-added to the visual tree, which would replace these
-    ''' controls with fresh instances. The button-selection page is not created here because the
+    ''' Loaded can fire again if this page is re-added to the visual tree, so these controls are
+    ''' created only the first time. The button-selection page is not created here because the
     ''' XAML declares it as the initial content.
     ''' </summary>
     Private Sub MainWindow_Loaded(sender As Object, e As System.Windows.RoutedEventArgs) Handles MyBase.Loaded
+        If ctlGP1FingerGestures1 IsNot Nothing Then Exit Sub
         ctlGP1FingerGestures1 = New ctlGP1FingerGestures
         ctlGP2FingerGestures1 = New ctlGP2FingerGestures
         ctlGP3FingerGestures1 = New ctlGP3FingerGestures
