@@ -12,7 +12,7 @@ Public Class ApplicationSettings
         Me.Height = gMainWindowSize.Y
     End Sub
 
-    Private Sub WarningDeleteDevice_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub ApplicationSettings_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.Key
             Case Key.Escape
                 ' Marking Escape handled stops the key routing further once this window closes.

@@ -9,9 +9,9 @@ Partial Public Class MainWindowContent
     Public Event StartDragMove(ByVal sender As Object)
 
     ''' <summary>
-    ''' Wired to MouseDown. DragMove throws unless the left button is held, hence the check.
+    ''' DragMove throws unless the left button is held, hence the check.
     ''' </summary>
-    Private Sub TitleBar_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles TitleBar.MouseDown
+    Private Sub TitleBar_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles TitleBar.MouseDown
         If e.LeftButton = Input.MouseButtonState.Pressed Then
             RaiseEvent StartDragMove(Me)
         End If

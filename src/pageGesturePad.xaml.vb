@@ -9,7 +9,7 @@ Class pageGesturePad
     ''' created only the first time. The button-selection page is not created here because the
     ''' XAML declares it as the initial content.
     ''' </summary>
-    Private Sub MainWindow_Loaded(sender As Object, e As System.Windows.RoutedEventArgs) Handles MyBase.Loaded
+    Private Sub pageGesturePad_Loaded(sender As Object, e As System.Windows.RoutedEventArgs) Handles MyBase.Loaded
         If ctlGP1FingerGestures1 IsNot Nothing Then Exit Sub
         ctlGP1FingerGestures1 = New ctlGP1FingerGestures
         ctlGP2FingerGestures1 = New ctlGP2FingerGestures
