@@ -48,8 +48,7 @@ Public Class ctlHeaderItem
             ' The caption is measured with the en-us culture and the label's font family and size.
             ' The Integer result is rounded, so 57.6 becomes 58. Content must not be Nothing.
             Dim theText = New FormattedText(lblContent.Content.ToString, System.Globalization.CultureInfo.GetCultureInfo("en-us"), FlowDirection.LeftToRight, New Typeface(lblContent.FontFamily.ToString), lblContent.FontSize, System.Windows.Media.Brushes.Black)
-            Dim theWidth As Integer = theText.Width
-            Return theWidth
+            Return theText.Width
         End Get
     End Property
 

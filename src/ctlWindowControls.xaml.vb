@@ -41,10 +41,10 @@ Partial Public Class ctlWindowControls
     Private Sub ShowControls()
         ' Exactly one shape ends up Visible. Hidden keeps each shape's space, so the four can
         ' share the grid cell.
-        Me.windowClose.Visibility = BooleanToVisibility((_windowControlType = ewindowControlType.windowClose))
-        Me.windowMax.Visibility = BooleanToVisibility((_windowControlType = ewindowControlType.windowMax))
-        Me.windowMin.Visibility = BooleanToVisibility((_windowControlType = ewindowControlType.windowMin))
-        Me.windowSettings.Visibility = BooleanToVisibility((_windowControlType = ewindowControlType.windowSettings))
+        Me.windowClose.Visibility = BooleanToVisibility(_windowControlType = ewindowControlType.windowClose)
+        Me.windowMax.Visibility = BooleanToVisibility(_windowControlType = ewindowControlType.windowMax)
+        Me.windowMin.Visibility = BooleanToVisibility(_windowControlType = ewindowControlType.windowMin)
+        Me.windowSettings.Visibility = BooleanToVisibility(_windowControlType = ewindowControlType.windowSettings)
     End Sub
 
     Private Function BooleanToVisibility(ByVal Value1 As Boolean) As Visibility

@@ -14,7 +14,7 @@ Public Class ctlWindowControlsBlock
     ''' </summary>
     WriteOnly Property Maximised As Boolean
         Set(value As Boolean)
-            ctlWindowMax1.IsEnabled = Not (value)
+            ctlWindowMax1.IsEnabled = Not value
         End Set
     End Property
 
